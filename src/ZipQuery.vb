@@ -26,9 +26,15 @@ Public Class ZipQuery
 
             ' The file is reread on every Enter, so changes to it show without a restart.
             strary = File.ReadAllLines(zipfile, Encoding.GetEncoding("Shift_JIS"))
-            ' Input is a regex pattern, so "." or "(" act as syntax. An invalid pattern throws
-            ' here.
-            Dim reg As New Regex(TextBoxZip.Text)
+            ' Input is a regex pattern, so "." or "(" act as syntax. An invalid pattern is
+            ' reported in the status bar.
+            Dim reg As Regex
+            Try
+                reg = New Regex(TextBoxZip.Text)
+            Catch ex As ArgumentException
+                ToolStripStatusLabel1.Text = ex.Message
+                Exit Sub
+            End Try
             i = 0
             ListBoxResult.Items.Clear()
             ListBoxResult.BeginUpdate()
@@ -59,7 +65,13 @@ Public Class ZipQuery
             End If
 
             strary = File.ReadAllLines(zipfile, Encoding.GetEncoding("Shift_JIS"))
-            Dim reg As New Regex(TextBoxAddress.Text)
+            Dim reg As Regex
+            Try
+                reg = New Regex(TextBoxAddress.Text)
+            Catch ex As ArgumentException
+                ToolStripStatusLabel1.Text = ex.Message
+                Exit Sub
+            End Try
             i = 0
             ListBoxResult.Items.Clear()
             ListBoxResult.BeginUpdate()

@@ -66,4 +66,14 @@ Public Class ZipQueryTests
         Assert.Equal({"5300001 大阪府大阪市北区梅田"}, Results())
         Assert.Equal("1 records", Status())
     End Sub
+
+    <Fact>
+    Public Sub InvalidPatternIsReportedAndLeavesTheList()
+        Enter("TextBoxZip", "530")
+        Enter("TextBoxZip", "(10")
+        Assert.DoesNotContain("records", Status())
+        Enter("TextBoxAddress", "[a")
+        Assert.DoesNotContain("records", Status())
+        Assert.Equal({"5300001 大阪府大阪市北区梅田"}, Results())
+    End Sub
 End Class
