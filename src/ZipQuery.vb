@@ -8,9 +8,8 @@ Public Class ZipQuery
     Dim zipfile As String
 
     Private Sub ZipQuery_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim dir As String = System.Environment.CurrentDirectory
         ' Fixed once at load from the working directory, not the executable's folder.
-        zipfile = dir + "\zip_sjis.csv"
+        zipfile = System.Environment.CurrentDirectory + "\zip_sjis.csv"
     End Sub
 
     Private Sub TextBoxZip_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxZip.KeyPress
